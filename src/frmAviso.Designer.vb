@@ -130,7 +130,7 @@ Partial Class frmAviso
         Me.cmdCancelar.Location = New System.Drawing.Point(304, 308)
         Me.cmdCancelar.Name = "cmdCancelar"
         Me.cmdCancelar.Size = New System.Drawing.Size(312, 64)
-        Me.cmdCancelar.TabIndex = 320
+        Me.cmdCancelar.TabIndex = 372
         Me.cmdCancelar.Text = "Cancelar"
         Me.cmdCancelar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.cmdCancelar.UseVisualStyleBackColor = False
@@ -145,7 +145,7 @@ Partial Class frmAviso
         Me.cmdAceptar.Location = New System.Drawing.Point(356, 360)
         Me.cmdAceptar.Name = "cmdAceptar"
         Me.cmdAceptar.Size = New System.Drawing.Size(364, 68)
-        Me.cmdAceptar.TabIndex = 372
+        Me.cmdAceptar.TabIndex = 320
         Me.cmdAceptar.Text = "Aceptar"
         Me.cmdAceptar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.cmdAceptar.UseVisualStyleBackColor = False

@@ -27,6 +27,7 @@ Public Class frmAviso
         gColores.ColorearFormulario(Me)
         'cambiamos el tamaño del formulario:
         gCambiarTamaño.CambiarTamaño(Me, Me.Width, Me.Height, tamaño.Width, tamaño.Height, True)
+        Me.StartPosition = FormStartPosition.Manual
         Me.Top = posicion.Y
         Me.Left = posicion.X
 

@@ -74,11 +74,13 @@ Public Class frmAvisoInventario
     Private Sub frmAvisoInventario_Load(sender As Object, e As EventArgs) Handles Me.Load
         'Ponemos el segundo panel encima del primero, en la misma posición.
         Me.frAviso2.Location = Me.frAviso1.Location
+        Me.frAviso2.Visible = True
 
         ' This runs after the constructor applied the scheme colours, so the label starts red. The
         ' tick toggles by comparing against Color.Red.
         Me.lblAtencion.ForeColor = Color.Red
         ColorearControles(Me.Frame4)
+        Me.tmrAtencion.Enabled = True
 
     End Sub
 

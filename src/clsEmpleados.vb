@@ -1,0 +1,3 @@
+Public Class clsEmpleados
+    Public Property Codigo As Long
+End Class
