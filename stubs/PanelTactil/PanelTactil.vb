@@ -43,14 +43,14 @@ Public Class PanelTactil
             Controls.Add(boton)
         Next
         If conFlechas Then
-            AgregarFlecha("<", 0, FlechaIzqVisible AndAlso pagina > 0, -1)
-            AgregarFlecha(">", Width \ 2, FlechaDerVisible AndAlso (pagina + 1) * porPagina < lista.Count, 1)
+            AgregarFlecha("<", 0, alto, FlechaIzqVisible AndAlso pagina > 0, -1)
+            AgregarFlecha(">", Width \ 2, alto, FlechaDerVisible AndAlso (pagina + 1) * porPagina < lista.Count, 1)
         End If
     End Sub
 
-    Private Sub AgregarFlecha(texto As String, izquierda As Integer, visible As Boolean, paso As Integer)
+    Private Sub AgregarFlecha(texto As String, izquierda As Integer, alto As Integer, visible As Boolean, paso As Integer)
         Dim flecha As New Button With {.Text = texto, .Visible = visible,
-            .Bounds = New Rectangle(izquierda, NumFilasPanelInterno * (Height \ (NumFilasPanelInterno + 1)), Width \ 2, Height \ (NumFilasPanelInterno + 1))}
+            .Bounds = New Rectangle(izquierda, NumFilasPanelInterno * alto, Width \ 2, alto)}
         AddHandler flecha.Click, Sub()
                                      pagina += paso
                                      MostrarPagina()
