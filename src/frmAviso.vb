@@ -106,6 +106,13 @@ Public Class frmAviso
         panelEmpleados.MostrarLista(gPanelEmpleados)
     End Sub
 
+    Private Sub frmAviso_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' The employee list is global and outlives this form: take back the handlers that Load added.
+        For Each fila As ObjetoPanel In gPanelEmpleados
+            RemoveHandler fila.ClickBoton, AddressOf Panel_Clickbtn
+        Next
+    End Sub
+
 
     Private Sub Panel_Clickbtn(sender As Object, fila As PanelTactil.ObjetoPanel)
         Dim f As New ObjetoPanel

@@ -61,6 +61,14 @@ Public Class frmAvisoTests
         aviso.panelEmpleados.Controls.Cast(Of Button)().Single(Function(b) b.Text = "Luis").PerformClick()
         Assert.Equal(DialogResult.OK, aviso.DialogResult)
         Assert.Equal(2L, aviso.codempleado)
+
+        ' A later notice over the same global list of employees leaves the closed one alone.
+        Dim siguiente As New frmAviso(2, "Aviso", "Leche", 5, 2, New Point(0, 0), New Size(832, 476))
+        siguiente.Show()
+        siguiente.cmdAceptar.PerformClick()
+        siguiente.panelEmpleados.Controls.Cast(Of Button)().Single(Function(b) b.Text = "Ana").PerformClick()
+        Assert.Equal(1L, siguiente.codempleado)
+        Assert.Equal(2L, aviso.codempleado)
     End Sub
 
     <Fact>
