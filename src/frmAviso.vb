@@ -100,7 +100,7 @@ Public Class frmAviso
 
     Private Sub cargarListaEmpleados()
         For Each fila As ObjetoPanel In gPanelEmpleados
-            fila.MostrarImagen = gUsarImagenEmpleados = True
+            fila.MostrarImagen = gUsarImagenEmpleados
             AddHandler fila.ClickBoton, AddressOf Panel_Clickbtn
         Next
         panelEmpleados.MostrarLista(gPanelEmpleados)
@@ -114,11 +114,9 @@ Public Class frmAviso
     End Sub
 
 
-    Private Sub Panel_Clickbtn(sender As Object, fila As PanelTactil.ObjetoPanel)
-        Dim f As New ObjetoPanel
-        f = fila
+    Private Sub Panel_Clickbtn(sender As Object, fila As ObjetoPanel)
         ' Valor must hold a clsEmpleados.
-        Dim E As clsEmpleados = f.Valor
+        Dim E As clsEmpleados = fila.Valor
         codempleado = E.Codigo
         Me.DialogResult = DialogResult.OK
         Me.Close()
